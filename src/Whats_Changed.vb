@@ -1,0 +1,10 @@
+Public Class Whats_Changed
+
+    ''' <summary>
+    ''' The only way out besides the title bar close box.
+    ''' </summary>
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        Me.Close()
+    End Sub
+
+End Class
