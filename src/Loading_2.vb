@@ -55,11 +55,11 @@ Public Class Loading_2
         If File.Exists("C:\ProgramData\Media Player X10\Playlists\Playlist1Contents.txt") = False Or File.Exists("C:\ProgramData\Media Player X10\Playlists\Playlist1SafeFileNames.txt") = False Then 'Checks if the playlist's files exist in correct folder
             My.Settings.Playlist1_Name = "" 'Sets the application settings for the Playlist's name to empty
             My.Settings.Save() 'Saves the application settings
-            ' DeleteFile throws when a file is absent, which is expected here because at least one
-            ' file is missing. Any such exception is ignored.
+            ' File.Delete passes over a file that is absent, so the other file of the pair is deleted
+            ' whichever of the two is missing. Any other exception is ignored.
             Try
-                My.Computer.FileSystem.DeleteFile("C:\ProgramData\Media Player X10\Playlists\Playlist1SafeFileNames.txt") 'Delete this file
-                My.Computer.FileSystem.DeleteFile("C:\ProgramData\Media Player X10\Playlists\Playlist1Contents.txt") 'Delete this file
+                File.Delete("C:\ProgramData\Media Player X10\Playlists\Playlist1SafeFileNames.txt") 'Delete this file
+                File.Delete("C:\ProgramData\Media Player X10\Playlists\Playlist1Contents.txt") 'Delete this file
                 My.Settings.Playlist1_Name = "" 'Sets the application settings for the Playlist's name to empty
                 My.Settings.Save() 'Saves the application settings
             Catch ex As Exception
@@ -69,8 +69,8 @@ Public Class Loading_2
         If File.Exists("C:\ProgramData\Media Player X10\Playlists\Playlist2Contents.txt") = False Or File.Exists("C:\ProgramData\Media Player X10\Playlists\Playlist2SafeFileNames.txt") = False Then 'Checks if the playlist's files exist in correct folder
             My.Settings.Playlist2_Name = "" 'Sets the application settings for the Playlist's name to empty
             Try
-                My.Computer.FileSystem.DeleteFile("C:\ProgramData\Media Player X10\Playlists\Playlist2SafeFileNames.txt") 'Delete this file
-                My.Computer.FileSystem.DeleteFile("C:\ProgramData\Media Player X10\Playlists\Playlist2Contents.txt") 'Delete this file
+                File.Delete("C:\ProgramData\Media Player X10\Playlists\Playlist2SafeFileNames.txt") 'Delete this file
+                File.Delete("C:\ProgramData\Media Player X10\Playlists\Playlist2Contents.txt") 'Delete this file
             Catch ex As Exception
                 'If an error is encountered then ignore it
             End Try
@@ -78,8 +78,8 @@ Public Class Loading_2
         If File.Exists("C:\ProgramData\Media Player X10\Playlists\Playlist3Contents.txt") = False Or File.Exists("C:\ProgramData\Media Player X10\Playlists\Playlist3SafeFileNames.txt") = False Then 'Checks if the playlist's files exist in correct folder
             My.Settings.Playlist3_Name = "" 'Sets the application settings for the Playlist's name to empty
             Try
-                My.Computer.FileSystem.DeleteFile("C:\ProgramData\Media Player X10\Playlists\Playlist3SafeFileNames.txt") 'Delete this file
-                My.Computer.FileSystem.DeleteFile("C:\ProgramData\Media Player X10\Playlists\Playlist3Contents.txt") 'Delete this file
+                File.Delete("C:\ProgramData\Media Player X10\Playlists\Playlist3SafeFileNames.txt") 'Delete this file
+                File.Delete("C:\ProgramData\Media Player X10\Playlists\Playlist3Contents.txt") 'Delete this file
             Catch ex As Exception
                 'If an error is encountered then ignore it
             End Try
@@ -87,8 +87,8 @@ Public Class Loading_2
         If File.Exists("C:\ProgramData\Media Player X10\Playlists\Playlist4Contents.txt") = False Or File.Exists("C:\ProgramData\Media Player X10\Playlists\Playlist4SafeFileNames.txt") = False Then 'Checks if the playlist's files exist in correct folder
             My.Settings.Playlist4_Name = "" 'Sets the application settings for the Playlist's name to empty
             Try
-                My.Computer.FileSystem.DeleteFile("C:\ProgramData\Media Player X10\Playlists\Playlist4SafeFileNames.txt") 'Delete this file
-                My.Computer.FileSystem.DeleteFile("C:\ProgramData\Media Player X10\Playlists\Playlist4Contents.txt") 'Delete this file
+                File.Delete("C:\ProgramData\Media Player X10\Playlists\Playlist4SafeFileNames.txt") 'Delete this file
+                File.Delete("C:\ProgramData\Media Player X10\Playlists\Playlist4Contents.txt") 'Delete this file
             Catch ex As Exception
                 'If an error is encountered then ignore it
             End Try
