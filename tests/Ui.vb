@@ -16,15 +16,19 @@ Friend Module Ui
                                      Catch ex As Exception
                                          failure = ex
                                      Finally
-                                         For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                             form.Close()
-                                         Next
+                                         CloseOpenForms()
                                      End Try
                                  End Sub)
         thread.SetApartmentState(ApartmentState.STA)
         thread.Start()
         Assert.True(thread.Join(60000), "the UI thread did not end")
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    Sub CloseOpenForms()
+        For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
+            form.Close()
+        Next
     End Sub
 
     ''' <summary>
@@ -48,9 +52,7 @@ Friend Module Ui
                                                    Catch ex As Exception
                                                        failure = ex
                                                    End Try
-                                                   For Each form As Form In Application.OpenForms.Cast(Of Form).ToList()
-                                                       form.Close()
-                                                   Next
+                                                   CloseOpenForms()
                                                End Sub
                        driver.Start()
                        Media_Player_X10.My.MyApplication.Main(New String() {})
