@@ -6,7 +6,7 @@ Public Class Create_a_Username_And_password
         Dim UseRname As String = ""
 
 
-        If TextBox8.Text.Length <= 0 Or TextBox8.Text.Length > 4 Then
+        If TextBox8.Text.Length <> 4 Then
             MsgBox("Please Enter a Four Digit Number Or Letter For the Recovery Code.")
             Can_Continue = "False"
         Else
@@ -32,8 +32,8 @@ Public Class Create_a_Username_And_password
 
         If UseRname = "True" And PassWord = "True" And CBool(Can_Continue) Then
             My.Settings.UserName = TextBox2.Text
-            My.Settings.Password = TextBox5.Text
-            My.Settings.Recovery_Code = TextBox8.Text
+            My.Settings.Password = Hash(TextBox5.Text)
+            My.Settings.Recovery_Code = Hash(TextBox8.Text)
             MsgBox("Created Successfully")
 
             My.Settings.Created = True
@@ -46,6 +46,16 @@ Public Class Create_a_Username_And_password
         End If
 
     End Sub
+
+    ''' <summary>
+    ''' Returns a salted PBKDF2 hash of the text as Base64 salt and hash joined by ":", so that the
+    ''' user settings hold no plain password or recovery code.
+    ''' </summary>
+    Private Function Hash(ByVal Text As String) As String
+        Using Pbkdf2 As New System.Security.Cryptography.Rfc2898DeriveBytes(Text, 16, 100000, System.Security.Cryptography.HashAlgorithmName.SHA256)
+            Return Convert.ToBase64String(Pbkdf2.Salt) & ":" & Convert.ToBase64String(Pbkdf2.GetBytes(32))
+        End Using
+    End Function
 
     Private Sub Button2_Click(sender As System.Object, e As System.EventArgs) Handles Button2.Click
         Settings.RadioButton1.Visible = False

@@ -19,10 +19,18 @@ Public Class FormsTests
                        Assert.True(dialog.IsDisposed)
                        Assert.True(Media_Player_X10.My.Forms.Settings.RadioButton1.Visible AndAlso Media_Player_X10.My.Forms.Settings.RadioButton2.Visible)
                    End Sub)
-        Assert.Equal({"alice", "pw12", "AB12"}, {Media_Player_X10.My.Settings.UserName, Media_Player_X10.My.Settings.Password, Media_Player_X10.My.Settings.Recovery_Code})
+        Assert.Equal("alice", Media_Player_X10.My.Settings.UserName)
+        Assert.True(IsHashOf("pw12", Media_Player_X10.My.Settings.Password) AndAlso IsHashOf("AB12", Media_Player_X10.My.Settings.Recovery_Code))
         Assert.True(Media_Player_X10.My.Settings.Created)
         Assert.False(Media_Player_X10.My.Settings.Recovery_Invalid)
     End Sub
+
+    Private Shared Function IsHashOf(ByVal text As String, ByVal stored As String) As Boolean
+        Dim parts = stored.Split(":"c)
+        Using pbkdf2 As New Security.Cryptography.Rfc2898DeriveBytes(text, Convert.FromBase64String(parts(0)), 100000, Security.Cryptography.HashAlgorithmName.SHA256)
+            Return parts(0).Length > 0 AndAlso Convert.ToBase64String(pbkdf2.GetBytes(32)) = parts(1)
+        End Using
+    End Function
 
     <Theory>
     <InlineData("alice", "pw12", "pw12", "", "Please Enter a Four Digit Number Or Letter For the Recovery Code.")>
