@@ -14,11 +14,11 @@ Public Class Create_a_Username_And_password
         End If
 
 
-        If TextBox6.Text.ToString() <> TextBox5.Text.ToString() Or TextBox6.Text.Length = 0 Then
+        If TextBox6.Text <> TextBox5.Text Or TextBox6.Text.Length = 0 Then
             MsgBox("Both Passwords Do Not Match")
             PassWord = "False"
         End If
-        If TextBox6.Text.ToString() = TextBox5.Text.ToString() And TextBox6.Text.Length >= 1 Then
+        If TextBox6.Text = TextBox5.Text And TextBox6.Text.Length >= 1 Then
             PassWord = "True"
         End If
 
