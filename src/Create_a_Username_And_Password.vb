@@ -3,7 +3,7 @@ Public Class Create_a_Username_And_password
     Private Sub Button1_Click(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         Dim Can_Continue As String = ""
         Dim PassWord As String = ""
-        Dim UseRname As String = ""
+        Dim UserName As String = ""
 
 
         If TextBox8.Text.Length <> 4 Then
@@ -23,14 +23,14 @@ Public Class Create_a_Username_And_password
         End If
 
         If TextBox2.Text.Length = 0 Then
-            UseRname = "False"
+            UserName = "False"
             MsgBox("Please Enter A Username")
         Else
-            UseRname = "True"
+            UserName = "True"
         End If
 
 
-        If UseRname = "True" And PassWord = "True" And CBool(Can_Continue) Then
+        If UserName = "True" And PassWord = "True" And CBool(Can_Continue) Then
             My.Settings.UserName = TextBox2.Text
             My.Settings.Password = Hash(TextBox5.Text)
             My.Settings.Recovery_Code = Hash(TextBox8.Text)
